@@ -130,7 +130,7 @@ Public Class Editor
         If selObs.isShared Then
 
             'Locate the HopperObs
-            selHopperObs = selObs.HopperCopy()
+            selHopperObs = selObs.HopperCopy
 
             'Update Name and Owner
             selHopperObs.NameLabel.Text = selObs.NameLabel.Text

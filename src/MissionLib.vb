@@ -441,7 +441,7 @@ Public Class MissionLib
     ''' products are not copied.
     ''' </summary>
     Public Function CopyObservation(ByVal selObs As MissionObs)
-        Dim objEditor As a
+        Dim objEditor As Editor
         Dim objObs As EditorObs
         Dim objAct As EditorAct
         Dim objDat As EditorDat
