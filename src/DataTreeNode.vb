@@ -98,11 +98,11 @@ Public Class DataTreeNode
         ' Each call flips the flag and loads the matching icon. The image paths are relative to
         ' the working directory.
         If isVisible Then
-            imgToggle.Image = Image.FromFile("images\isVisible_false.gif")
+            imgToggle.Image = Image.FromFile("images/isVisible_false.gif")
             isVisible = False
 
         Else
-            imgToggle.Image = Image.FromFile("images\isVisible_true.gif")
+            imgToggle.Image = Image.FromFile("images/isVisible_true.gif")
             isVisible = True
 
         End If
@@ -114,11 +114,11 @@ Public Class DataTreeNode
     Friend Sub setVisible(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         If isVisible Then
-            imgToggle.Image = Image.FromFile("images\isVisible_false.gif")
+            imgToggle.Image = Image.FromFile("images/isVisible_false.gif")
             isVisible = False
 
         Else
-            imgToggle.Image = Image.FromFile("images\isVisible_true.gif")
+            imgToggle.Image = Image.FromFile("images/isVisible_true.gif")
             isVisible = True
 
         End If
@@ -129,11 +129,11 @@ Public Class DataTreeNode
     Public Sub setExpanded()
 
         If isExpanded Then
-            imgExpand.Image = Image.FromFile("images\isExpanded_false.gif")
+            imgExpand.Image = Image.FromFile("images/isExpanded_false.gif")
             isExpanded = False
 
         Else
-            imgExpand.Image = Image.FromFile("images\isExpanded_true.gif")
+            imgExpand.Image = Image.FromFile("images/isExpanded_true.gif")
             isExpanded = True
         End If
 
@@ -144,11 +144,11 @@ Public Class DataTreeNode
     Public Sub setExpanded(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         If isExpanded Then
-            imgExpand.Image = Image.FromFile("images\isExpanded_false.gif")
+            imgExpand.Image = Image.FromFile("images/isExpanded_false.gif")
             isExpanded = False
 
         Else
-            imgExpand.Image = Image.FromFile("images\isExpanded_true.gif")
+            imgExpand.Image = Image.FromFile("images/isExpanded_true.gif")
             isExpanded = True
         End If
 
@@ -160,11 +160,11 @@ Public Class DataTreeNode
     Public Sub setDetailed()
 
         If isDetailed Then
-            imgDetail.Image = Image.FromFile("images\isDetailed_false.gif")
+            imgDetail.Image = Image.FromFile("images/isDetailed_false.gif")
             isDetailed = False
 
         Else
-            imgDetail.Image = Image.FromFile("images\isDetailed_true.gif")
+            imgDetail.Image = Image.FromFile("images/isDetailed_true.gif")
             isDetailed = True
         End If
 
@@ -175,11 +175,11 @@ Public Class DataTreeNode
     Public Sub setDetailed(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         If isDetailed Then
-            imgDetail.Image = Image.FromFile("images\isDetailed_false.gif")
+            imgDetail.Image = Image.FromFile("images/isDetailed_false.gif")
             isDetailed = False
 
         Else
-            imgDetail.Image = Image.FromFile("images\isDetailed_true.gif")
+            imgDetail.Image = Image.FromFile("images/isDetailed_true.gif")
             isDetailed = True
         End If
 

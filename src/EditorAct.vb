@@ -20,12 +20,12 @@ Public Class EditorAct
         ' Without a location, imgToggle stays at x=0 on the left edge.
         imgToggle.Size = New Size(20, 20)
         imgToggle.BorderStyle = BorderStyle.None
-        imgToggle.Image = Image.FromFile("images\isVisible_false.gif")
+        imgToggle.Image = Image.FromFile("images/isVisible_false.gif")
 
         imgIcon.Location = New Point(60, 0)
         imgIcon.Size = New Size(20, 20)
         imgIcon.BorderStyle = BorderStyle.None
-        imgIcon.Image = Image.FromFile("images\icon_activity.gif")
+        imgIcon.Image = Image.FromFile("images/icon_activity.gif")
 
         ' The label spans x=80 to 380, under imgDetail at x=275. Adding imgDetail first keeps it
         ' in front.
@@ -38,7 +38,7 @@ Public Class EditorAct
         imgDetail.Location = New Point(275, 0)
         imgDetail.Size = New Size(25, 20)
         imgDetail.BorderStyle = BorderStyle.None
-        imgDetail.Image = Image.FromFile("images\isDetailed_false.gif")
+        imgDetail.Image = Image.FromFile("images/isDetailed_false.gif")
 
         ' Insert PicBoxes into Activity panel as necessary
         Me.Controls.Add(imgDetail)

@@ -19,19 +19,19 @@ Public Class EditorObs
 
 		Me.imgToggle.Size = New Size(20, 20)
 		Me.imgToggle.BorderStyle = BorderStyle.None
-		Me.imgToggle.Image = System.Drawing.Image.FromFile("images\isVisible_false.gif")
+		Me.imgToggle.Image = System.Drawing.Image.FromFile("images/isVisible_false.gif")
 
 		' Observation indent is expand at 40, icon at 50, label at 70, ten pixels right of day
 		' rows.
 		Me.imgExpand.Location = New Point(40, 0)
 		Me.imgExpand.Size = New Size(10, 20)
 		Me.imgExpand.BorderStyle = BorderStyle.None
-		Me.imgExpand.Image = System.Drawing.Image.FromFile("images\isExpanded_false.gif")
+		Me.imgExpand.Image = System.Drawing.Image.FromFile("images/isExpanded_false.gif")
 
 		Me.imgIcon.Location = New Point(50, 0)
 		Me.imgIcon.Size = New Size(20, 20)
 		Me.imgIcon.BorderStyle = BorderStyle.None
-        Me.imgIcon.Image = System.Drawing.Image.FromFile("images\icon_folder.gif")
+        Me.imgIcon.Image = System.Drawing.Image.FromFile("images/icon_folder.gif")
 
 		Me.NameLabel.Location = New Point(70, 0)
 		Me.NameLabel.Size = New Size(300, 20)
@@ -42,7 +42,7 @@ Public Class EditorObs
 		Me.imgDetail.Location = New Point(275, 0)
 		Me.imgDetail.Size = New Size(25, 20)
 		Me.imgDetail.BorderStyle = BorderStyle.None
-		Me.imgDetail.Image = System.Drawing.Image.FromFile("images\isDetailed_false.gif")
+		Me.imgDetail.Image = System.Drawing.Image.FromFile("images/isDetailed_false.gif")
 
 		' Added first so it sits on top of the 300-wide label, which starts at 70 and passes under
 		' it.

@@ -23,12 +23,12 @@ Public Class HopperAct
         ' No location is set, so imgToggle stays at the top-left of the row.
         imgToggle.Size = New Size(20, 20)
         imgToggle.BorderStyle = BorderStyle.None
-        imgToggle.Image = Image.FromFile("images\isVisible_false.gif")
+        imgToggle.Image = Image.FromFile("images/isVisible_false.gif")
 
         imgIcon.Location = New Point(60, 0)
         imgIcon.Size = New Size(20, 20)
         imgIcon.BorderStyle = BorderStyle.None
-        imgIcon.Image = Image.FromFile("images\icon_activity.gif")
+        imgIcon.Image = Image.FromFile("images/icon_activity.gif")
 
         ' The label spans x=80 to 380 and runs under imgDetail at x=275. imgDetail is added first,
         ' so it sits on top.
@@ -41,7 +41,7 @@ Public Class HopperAct
         imgDetail.Location = New Point(275, 0)
         imgDetail.Size = New Size(25, 20)
         imgDetail.BorderStyle = BorderStyle.None
-        imgDetail.Image = Image.FromFile("images\isDetailed_false.gif")
+        imgDetail.Image = Image.FromFile("images/isDetailed_false.gif")
 
         ' Insert PicBoxes into Activity panel as necessary
         Me.Controls.Add(imgDetail)

@@ -18,17 +18,17 @@ Public Class HopperObs
 
 		Me.imgToggle.Size = New Size(20, 20)
 		Me.imgToggle.BorderStyle = BorderStyle.None
-		Me.imgToggle.Image = System.Drawing.Image.FromFile("images\isVisible_false.gif")
+		Me.imgToggle.Image = System.Drawing.Image.FromFile("images/isVisible_false.gif")
 
 		Me.imgExpand.Location = New Point(40, 0)
 		Me.imgExpand.Size = New Size(10, 20)
 		Me.imgExpand.BorderStyle = BorderStyle.None
-		Me.imgExpand.Image = System.Drawing.Image.FromFile("images\isExpanded_false.gif")
+		Me.imgExpand.Image = System.Drawing.Image.FromFile("images/isExpanded_false.gif")
 
 		Me.imgIcon.Location = New Point(50, 0)
 		Me.imgIcon.Size = New Size(20, 20)
 		Me.imgIcon.BorderStyle = BorderStyle.None
-		Me.imgIcon.Image = System.Drawing.Image.FromFile("images\icon_folder.gif")
+		Me.imgIcon.Image = System.Drawing.Image.FromFile("images/icon_folder.gif")
 
 		Me.NameLabel.Location = New Point(70, 0)
 		Me.NameLabel.Size = New Size(300, 20)
@@ -39,7 +39,7 @@ Public Class HopperObs
 		Me.imgDetail.Location = New Point(275, 0)
 		Me.imgDetail.Size = New Size(25, 20)
 		Me.imgDetail.BorderStyle = BorderStyle.None
-		Me.imgDetail.Image = System.Drawing.Image.FromFile("images\isDetailed_false.gif")
+		Me.imgDetail.Image = System.Drawing.Image.FromFile("images/isDetailed_false.gif")
 
 		' The detail icon is added first to stay above the label running underneath it, from 70 to
 		' 370.

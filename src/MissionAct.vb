@@ -25,18 +25,18 @@ Public Class MissionAct
 
         imgToggle.Size = New Size(20, 20)
         imgToggle.BorderStyle = BorderStyle.None
-        imgToggle.Image = Image.FromFile("images\isVisible_false.gif")
+        imgToggle.Image = Image.FromFile("images/isVisible_false.gif")
 
         ' The expand button fills x=50 to 60, just left of the icon at 60.
         imgExpand.Location = New Point(50, 0)
         imgExpand.Size = New Size(10, 20)
         imgExpand.BorderStyle = BorderStyle.None
-        imgExpand.Image = Image.FromFile("images\isExpanded_false.gif")
+        imgExpand.Image = Image.FromFile("images/isExpanded_false.gif")
 
         imgIcon.Location = New Point(60, 0)
         imgIcon.Size = New Size(20, 20)
         imgIcon.BorderStyle = BorderStyle.None
-        imgIcon.Image = Image.FromFile("images\icon_activity.gif")
+        imgIcon.Image = Image.FromFile("images/icon_activity.gif")
 
         NameLabel.Location = New Point(80, 0)
         NameLabel.Size = New Size(300, 20)
@@ -47,7 +47,7 @@ Public Class MissionAct
         imgDetail.Location = New Point(275, 0)
         imgDetail.Size = New Size(25, 20)
         imgDetail.BorderStyle = BorderStyle.None
-        imgDetail.Image = Image.FromFile("images\isDetailed_false.gif")
+        imgDetail.Image = Image.FromFile("images/isDetailed_false.gif")
 
         ' Insert PicBoxes into Activity panel as necessary
         Me.Controls.Add(imgDetail)

@@ -20,7 +20,7 @@ Public Class MissionDat
         imgIcon.Location = New Point(70, 4)
         imgIcon.Size = New Size(32, 32)
         imgIcon.BorderStyle = BorderStyle.FixedSingle
-        imgIcon.Image = Image.FromFile("images\icon_data.gif")
+        imgIcon.Image = Image.FromFile("images/icon_data.gif")
 
         NameLabel.Location = New Point(110, 0)
         NameLabel.Size = New Size(190, 20)

@@ -20,19 +20,19 @@ Public Class MissionSol
 		Me.imgToggle.BorderStyle = BorderStyle.None
 		' FromFile resolves the path against the working directory and throws if the file is
 		' missing.
-		Me.imgToggle.Image = System.Drawing.Image.FromFile("images\isVisible_false.gif")
+		Me.imgToggle.Image = System.Drawing.Image.FromFile("images/isVisible_false.gif")
 
 		' Day rows indent less than observation rows: expand at 30, icon at 40, label at 60,
 		' against 40, 50 and 70.
 		Me.imgExpand.Location = New Point(30, 0)
 		Me.imgExpand.Size = New Size(10, 20)
 		Me.imgExpand.BorderStyle = BorderStyle.None
-		Me.imgExpand.Image = System.Drawing.Image.FromFile("images\isExpanded_false.gif")
+		Me.imgExpand.Image = System.Drawing.Image.FromFile("images/isExpanded_false.gif")
 
 		Me.imgIcon.Location = New Point(40, 0)
 		Me.imgIcon.Size = New Size(20, 20)
 		Me.imgIcon.BorderStyle = BorderStyle.None
-		Me.imgIcon.Image = System.Drawing.Image.FromFile("images\icon_solfolder.gif")
+		Me.imgIcon.Image = System.Drawing.Image.FromFile("images/icon_solfolder.gif")
 
 		Me.NameLabel.Location = New Point(60, 0)
 		Me.NameLabel.Size = New Size(300, 20)
@@ -43,7 +43,7 @@ Public Class MissionSol
 		Me.imgDetail.Location = New Point(275, 0)
 		Me.imgDetail.Size = New Size(25, 20)
 		Me.imgDetail.BorderStyle = BorderStyle.None
-		Me.imgDetail.Image = System.Drawing.Image.FromFile("images\isDetailed_false.gif")
+		Me.imgDetail.Image = System.Drawing.Image.FromFile("images/isDetailed_false.gif")
 
 		' Controls added earlier sit higher in z-order. The detail icon is added first, so it
 		' stays above the label, which runs from 60 to 360 underneath it.
