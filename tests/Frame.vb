@@ -1,0 +1,57 @@
+Imports System.Reflection
+
+''' <summary>
+''' Each test gets a real MainWin, shown, and raises events on its controls the way Windows Forms
+''' does, through their protected On... methods, so the program's own handlers run.
+''' </summary>
+Public MustInherit Class Frame
+    Implements IDisposable
+
+    Protected ReadOnly Win As New MainWin
+
+    Protected Sub New()
+        Win.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Win.Dispose()
+    End Sub
+
+    Protected Shared Sub Raise(ByVal target As Control, ByVal name As String, ByVal args As EventArgs)
+        target.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, _
+            New Type() {args.GetType()}, Nothing).Invoke(target, New Object() {args})
+    End Sub
+
+    Protected Shared Sub Click(ByVal target As Control)
+        Raise(target, "Click", EventArgs.Empty)
+    End Sub
+
+    Protected Shared Sub DoubleClick(ByVal target As Control)
+        Raise(target, "DoubleClick", EventArgs.Empty)
+    End Sub
+
+    ' Clicks the toolbar button of a palette that carries this tooltip.
+    Protected Shared Sub Press(ByVal bar As ToolBar, ByVal toolTip As String)
+        For Each button As ToolBarButton In bar.Buttons
+            If button.ToolTipText = toolTip Then
+                Raise(bar, "ButtonClick", New ToolBarButtonClickEventArgs(button))
+                Return
+            End If
+        Next
+        Throw New ArgumentException(toolTip)
+    End Sub
+
+    ' Drags a row's icon onto a palette's tree panel; it is dropped only where DragEnter allows.
+    Protected Shared Function Drag(ByVal icon As PictureBox, ByVal target As Panel) As DragDropEffects
+        Dim args As New DragEventArgs(New DataObject(icon), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
+        Raise(target, "DragEnter", args)
+        If args.Effect <> DragDropEffects.None Then Raise(target, "DragDrop", args)
+        Return args.Effect
+    End Function
+
+    Protected Function OpenWindows(ByVal kind As Type) As Integer
+        Return Win.MdiChildren.Count(Function(f) f.GetType() Is kind AndAlso Not f.IsDisposed)
+    End Function
+
+End Class
