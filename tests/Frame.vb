@@ -50,8 +50,28 @@ Public MustInherit Class Frame
         Return args.Effect
     End Function
 
-    Protected Function OpenWindows(ByVal kind As Type) As Integer
-        Return Win.MdiChildren.Count(Function(f) f.GetType() Is kind AndAlso Not f.IsDisposed)
+    Protected Function HopperRows() As HopperObs()
+        Return Win.childHopper.arraySol(0).arrayObservation
+    End Function
+
+    Protected Function EditorRows() As EditorObs()
+        Return Win.childEditor.arraySol(0).arrayObservation
+    End Function
+
+    Protected Shared Function Names(ByVal rows As IEnumerable(Of DataTreeNode)) As String()
+        Return rows.Select(Function(r) r.NameLabel.Text).ToArray()
+    End Function
+
+    ' A copied observation keeps the name and owner, and every activity's fields in order.
+    Protected Shared Sub AssertCopied(ByVal source As Observation, ByVal copy As Observation)
+        Assert.Equal(source.NameLabel.Text, copy.NameLabel.Text)
+        Assert.Equal(source.OwnerLabel.Text, copy.OwnerLabel.Text)
+        Assert.Equal(Fields(CallByName(source, "arrayActivity", CallType.Get)), Fields(CallByName(copy, "arrayActivity", CallType.Get)))
+    End Sub
+
+    Private Shared Function Fields(ByVal activities As IEnumerable(Of Activity)) As String()
+        Return activities.Select(Function(a) String.Join("|", a.NameLabel.Text, a.InstrumentLabel.Text, _
+            a.PriorityLabel.Text, a.TargetLabel.Text, a.TargetTypeLabel.Text)).ToArray()
     End Function
 
 End Class
