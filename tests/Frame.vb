@@ -66,8 +66,13 @@ Public MustInherit Class Frame
     Protected Shared Sub AssertCopied(ByVal source As Observation, ByVal copy As Observation)
         Assert.Equal(source.NameLabel.Text, copy.NameLabel.Text)
         Assert.Equal(source.OwnerLabel.Text, copy.OwnerLabel.Text)
-        Assert.Equal(Fields(CallByName(source, "arrayActivity", CallType.Get)), Fields(CallByName(copy, "arrayActivity", CallType.Get)))
+        Assert.Equal(Fields(Activities(source)), Fields(Activities(copy)))
     End Sub
+
+    ' Each palette's observation class declares its own arrayActivity, so it is read late-bound.
+    Protected Shared Function Activities(ByVal row As Object) As Activity()
+        Return row.arrayActivity
+    End Function
 
     Private Shared Function Fields(ByVal activities As IEnumerable(Of Activity)) As String()
         Return activities.Select(Function(a) String.Join("|", a.NameLabel.Text, a.InstrumentLabel.Text, _

@@ -60,13 +60,13 @@ Public Class JobTests
         Assert.False(sol.isVisible)
 
         For Each row As Observation In New Observation() {HopperRows(1), EditorRows(0)}
-            Dim activities As Activity() = CallByName(row, "arrayActivity", CallType.Get)
+            Dim children = Activities(row)
             Click(row.imgExpand)
-            Assert.All(activities, Sub(a) Assert.True(a.Visible))
-            Click(activities(0).imgDetail)
-            Assert.True(activities(0).DetailPanel.Visible)
+            Assert.All(children, Sub(a) Assert.True(a.Visible))
+            Click(children(0).imgDetail)
+            Assert.True(children(0).DetailPanel.Visible)
             Click(row.imgExpand)
-            Assert.All(activities, Sub(a) Assert.False(a.Visible))
+            Assert.All(children, Sub(a) Assert.False(a.Visible))
         Next
     End Sub
 
