@@ -201,6 +201,7 @@ Public Class Hopper
         Dim parent As Observation
         ' Default: no drag and drop.
         obj = e.Data.GetData(GetType(PictureBox))
+        If obj Is Nothing Then Exit Sub
         parent = obj.Parent
         If parent.GetType().ToString() = "SAP_Prototype.EditorObs" Then
             e.Effect = DragDropEffects.Copy

@@ -42,9 +42,10 @@ Public MustInherit Class Frame
         Throw New ArgumentException(toolTip)
     End Sub
 
-    ' Drags a row's icon onto a palette's tree panel; it is dropped only where DragEnter allows.
-    Protected Shared Function Drag(ByVal icon As PictureBox, ByVal target As Panel) As DragDropEffects
-        Dim args As New DragEventArgs(New DataObject(icon), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
+    ' Drags a row's icon, or other data, onto a palette's tree panel; it is dropped only where
+    ' DragEnter allows.
+    Protected Shared Function Drag(ByVal data As Object, ByVal target As Panel) As DragDropEffects
+        Dim args As New DragEventArgs(New DataObject(data), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
         Raise(target, "DragEnter", args)
         If args.Effect <> DragDropEffects.None Then Raise(target, "DragDrop", args)
         Return args.Effect

@@ -150,6 +150,10 @@ Public Class JobTests
         Assert.Equal(DragDropEffects.Copy, Drag(dragged.imgIcon, Win.childEditor.Panelmain))
         Assert.Equal(3, EditorRows.Length)
         AssertCopied(dragged, EditorRows(2))
+
+        ' Text dragged in from another program is refused.
+        Assert.Equal(DragDropEffects.None, Drag("notes", Win.childEditor.Panelmain))
+        Assert.Equal(3, EditorRows.Length)
     End Sub
 
     <Fact>
@@ -203,6 +207,7 @@ Public Class JobTests
 
         ' An observation that was not checked out, dragged onto the Hopper, becomes a new one there.
         Dim own = EditorRows(0)
+        Assert.Equal(DragDropEffects.None, Drag("notes", Win.childHopper.Panelmain))
         Assert.Equal(DragDropEffects.Copy, Drag(own.imgIcon, Win.childHopper.Panelmain))
         Assert.Equal(4, HopperRows.Length)
         AssertCopied(own, HopperRows(3))
