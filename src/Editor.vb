@@ -55,10 +55,10 @@ Public Class Editor
 
         If Not oneSol.arrayObservation Is Nothing Then
 
-            ' Layout starts from the first observation's current position, so the tree keeps its
-            ' origin and every other row is placed below it.
-            x = oneSol.arrayObservation(0).Location.X
-            y = oneSol.arrayObservation(0).Location.Y
+            ' Layout starts from the panel's scrolled origin, so the tree keeps its origin when the
+            ' first observation is checked in, and every other row is placed below it.
+            x = Panelmain.AutoScrollPosition.X
+            y = Panelmain.AutoScrollPosition.Y
 
             Dim o, a As Object
             For o = 0 To UBound(oneSol.arrayObservation)
@@ -194,8 +194,9 @@ Public Class Editor
         selHopperObs.setUnlocked()
         selHopperObs.setSelected()
 
-        'Redraw the Hopper
+        'Redraw the Hopper and the Editor
         selHopper.redraw()
+        Me.redraw()
 
     End Function
 
