@@ -81,7 +81,7 @@ Public Class DataTreeNode
             ParentForm.TopWindow.deselectAll()
 
             If isLocked Then
-                Me.BackColor = Color.LightSteelBlue
+                Me.BackColor = Color.LightSlateGray
             Else
                 Me.BackColor = Color.CornflowerBlue
             End If

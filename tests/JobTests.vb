@@ -88,7 +88,7 @@ Public Class JobTests
         locked.setLocked()
         Click(locked)
         Assert.True(locked.isSelected)
-        Assert.Equal(Color.LightSteelBlue, locked.BackColor)
+        Assert.Equal(Color.LightSlateGray, locked.BackColor)
         Assert.False(sol.isSelected)
         Click(sol.NameLabel)
         Assert.Equal(Color.LightGray, locked.BackColor)
