@@ -260,7 +260,7 @@ Public Class MissionLib
         'Activity 2
         solDemo5.arrayObservation(0).AddActivity("MI_Barberton_7pos", "MI", 0, "Barberton", "Rock")
         solDemo5.arrayObservation(0).arrayActivity(1).AddDataProduct("Data Product 1", "Downloading")
-        solDemo5.arrayObservation(0).arrayActivity(1).AddDataProduct("Data Product 1", "Downloading")
+        solDemo5.arrayObservation(0).arrayActivity(1).AddDataProduct("Data Product 2", "Downloading")
         'Activity 3
         solDemo5.arrayObservation(0).AddActivity("MI_Barberton_1pos_stereo", "MI", 0, "Barberton", "Rock")
         solDemo5.arrayObservation(0).arrayActivity(2).AddDataProduct("Data Product 1", "Downloading")
