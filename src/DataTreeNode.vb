@@ -95,8 +95,9 @@ Public Class DataTreeNode
     ' Ways to set a DataTreeNode Labels to visible
     Friend Sub setVisible()
 
-        ' Each call flips the flag and loads the matching icon. The image paths are relative to
-        ' the working directory.
+        ' Each call flips the flag and loads the matching icon, then disposes the icon it replaced.
+        ' The image paths are relative to the working directory.
+        Dim oldImage As Image = imgToggle.Image
         If isVisible Then
             imgToggle.Image = Image.FromFile("images/isVisible_false.gif")
             isVisible = False
@@ -106,6 +107,7 @@ Public Class DataTreeNode
             isVisible = True
 
         End If
+        If Not oldImage Is Nothing Then oldImage.Dispose()
 
     End Sub
     ''' <summary>
@@ -113,6 +115,7 @@ Public Class DataTreeNode
     ''' </summary>
     Friend Sub setVisible(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        Dim oldImage As Image = imgToggle.Image
         If isVisible Then
             imgToggle.Image = Image.FromFile("images/isVisible_false.gif")
             isVisible = False
@@ -122,12 +125,14 @@ Public Class DataTreeNode
             isVisible = True
 
         End If
+        If Not oldImage Is Nothing Then oldImage.Dispose()
 
     End Sub
 
     ' Ways to change DataTreeNode to an expanded mode
     Public Sub setExpanded()
 
+        Dim oldImage As Image = imgExpand.Image
         If isExpanded Then
             imgExpand.Image = Image.FromFile("images/isExpanded_false.gif")
             isExpanded = False
@@ -136,6 +141,7 @@ Public Class DataTreeNode
             imgExpand.Image = Image.FromFile("images/isExpanded_true.gif")
             isExpanded = True
         End If
+        If Not oldImage Is Nothing Then oldImage.Dispose()
 
         ' The redraw runs after the flag flips, so the form reads the new isExpanded.
         ParentForm.redraw()
@@ -143,6 +149,7 @@ Public Class DataTreeNode
     End Sub
     Public Sub setExpanded(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        Dim oldImage As Image = imgExpand.Image
         If isExpanded Then
             imgExpand.Image = Image.FromFile("images/isExpanded_false.gif")
             isExpanded = False
@@ -151,6 +158,7 @@ Public Class DataTreeNode
             imgExpand.Image = Image.FromFile("images/isExpanded_true.gif")
             isExpanded = True
         End If
+        If Not oldImage Is Nothing Then oldImage.Dispose()
 
         ParentForm.redraw()
 
@@ -159,6 +167,7 @@ Public Class DataTreeNode
     ' Ways to change DataTreeNode to a detailed view
     Public Sub setDetailed()
 
+        Dim oldImage As Image = imgDetail.Image
         If isDetailed Then
             imgDetail.Image = Image.FromFile("images/isDetailed_false.gif")
             isDetailed = False
@@ -167,6 +176,7 @@ Public Class DataTreeNode
             imgDetail.Image = Image.FromFile("images/isDetailed_true.gif")
             isDetailed = True
         End If
+        If Not oldImage Is Nothing Then oldImage.Dispose()
 
         ' The redraw runs after the flag changes, so the layout sees the new isDetailed.
         ParentForm.redraw()
@@ -174,6 +184,7 @@ Public Class DataTreeNode
     End Sub
     Public Sub setDetailed(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        Dim oldImage As Image = imgDetail.Image
         If isDetailed Then
             imgDetail.Image = Image.FromFile("images/isDetailed_false.gif")
             isDetailed = False
@@ -182,6 +193,7 @@ Public Class DataTreeNode
             imgDetail.Image = Image.FromFile("images/isDetailed_true.gif")
             isDetailed = True
         End If
+        If Not oldImage Is Nothing Then oldImage.Dispose()
 
         ParentForm.redraw()
 

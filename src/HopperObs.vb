@@ -91,14 +91,18 @@ Public Class HopperObs
 	''' False.
 	''' </summary>
 	Public Sub setLocked()
+		Dim oldImage As Image = Me.imgIcon.Image
 		Me.imgIcon.Image = System.Drawing.Image.FromFile("images/icon_folder_locked.gif")
+		If Not oldImage Is Nothing Then oldImage.Dispose()
 		' LightGray is the only visual cue besides the icon that the row is locked.
 		Me.BackColor = Color.LightGray
 		Me.isLocked = True
 	End Sub
 
 	Public Sub setUnlocked()
+		Dim oldImage As Image = Me.imgIcon.Image
 		Me.imgIcon.Image = System.Drawing.Image.FromFile("images/icon_folder.gif")
+		If Not oldImage Is Nothing Then oldImage.Dispose()
 		' WhiteSmoke matches the constructor's colour, so unlocking reverses setLocked exactly.
 		Me.BackColor = Color.WhiteSmoke
 		Me.isLocked = False

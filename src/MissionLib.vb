@@ -534,6 +534,7 @@ Public Class MissionLib
     ''' drifts on every toggle.
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterArrow.Click
+        Dim oldImage As Image = FilterArrow.Image
         If FilterPanel.Visible = True Then
             ' The relative path resolves against the current working directory. A missing file
             ' makes Image.FromFile throw before any layout change happens.
@@ -548,5 +549,6 @@ Public Class MissionLib
             Panelmain.Size = New Size(321, Panelmain.Size.Height - 50)
             FilterPanel.Visible = True
         End If
+        If Not oldImage Is Nothing Then oldImage.Dispose()
     End Sub
 End Class
