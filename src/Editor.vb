@@ -288,12 +288,12 @@ Public Class Editor
     Private Sub Destination_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panelmain.DragEnter
 
         ' The drag data must be a PictureBox whose parent is an Observation. The effect stays None
-        ' for other data and for a locked observation, which refuse the drop.
+        ' for other data, for a locked observation and for the Editor's own, which refuse the drop.
         Dim dragPicture As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
         If dragPicture Is Nothing Then Exit Sub
         Dim parentObs As Observation = CType(dragPicture.Parent, Observation)
 
-        If Not parentObs.isLocked Then
+        If Not parentObs.isLocked And Not TypeOf parentObs Is EditorObs Then
             e.Effect = DragDropEffects.Copy
         End If
 

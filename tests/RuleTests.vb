@@ -89,8 +89,10 @@ Public Class RuleTests
         Assert.Equal(2, EditorRows.Length)
         AssertCopied(hopper(1), EditorRows(1))
 
-        ' A locked observation is refused by the Editor; the Hopper refuses all but Editor rows.
+        ' A locked observation and the Editor's own are refused by the Editor; the Hopper refuses
+        ' all but Editor rows.
         Assert.Equal(DragDropEffects.None, Drag(hopper(0).imgIcon, Win.childEditor.Panelmain))
+        Assert.Equal(DragDropEffects.None, Drag(EditorRows(0).imgIcon, Win.childEditor.Panelmain))
         Assert.Equal(2, EditorRows.Length)
         Assert.Equal(DragDropEffects.None, Drag(hopper(2).imgIcon, Win.childHopper.Panelmain))
         Assert.Equal(DragDropEffects.None, Drag(Win.childMission.arraySol(0).arrayObservation(0).imgIcon, Win.childHopper.Panelmain))
