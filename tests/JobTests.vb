@@ -205,9 +205,9 @@ Public Class JobTests
         copy.NameLabel.Text = "Renamed"
         copy.OwnerLabel.Text = "Geology"
 
+        Assert.Equal(DragDropEffects.None, Drag("notes", Win.childHopper.Panelmain))
         ' An observation that was not checked out, dragged onto the Hopper, becomes a new one there.
         Dim own = EditorRows(0)
-        Assert.Equal(DragDropEffects.None, Drag("notes", Win.childHopper.Panelmain))
         Assert.Equal(DragDropEffects.Copy, Drag(own.imgIcon, Win.childHopper.Panelmain))
         Assert.Equal(4, HopperRows.Length)
         AssertCopied(own, HopperRows(3))
