@@ -43,7 +43,7 @@ Partial Class ActivityProperties
     Friend WithEvents Notes As System.Windows.Forms.Label
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents uplinkTBox As System.Windows.Forms.TextBox
-    Friend WithEvents ownlinkTBox As System.Windows.Forms.TextBox
+    Friend WithEvents downlinkTBox As System.Windows.Forms.TextBox
     Friend WithEvents parameter1Label As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
@@ -122,7 +122,7 @@ Partial Class ActivityProperties
         Me.purposeTBox = New System.Windows.Forms.TextBox
         Me.purposeLabel = New System.Windows.Forms.Label
         Me.priorityGBox = New System.Windows.Forms.GroupBox
-        Me.ownlinkTBox = New System.Windows.Forms.TextBox
+        Me.downlinkTBox = New System.Windows.Forms.TextBox
         Me.uplinkTBox = New System.Windows.Forms.TextBox
         Me.downlinkCBox = New System.Windows.Forms.ComboBox
         Me.uplinkCBox = New System.Windows.Forms.ComboBox
@@ -303,7 +303,7 @@ Partial Class ActivityProperties
         '
         'priorityGBox
         '
-        Me.priorityGBox.Controls.Add(Me.ownlinkTBox)
+        Me.priorityGBox.Controls.Add(Me.downlinkTBox)
         Me.priorityGBox.Controls.Add(Me.uplinkTBox)
         Me.priorityGBox.Controls.Add(Me.downlinkCBox)
         Me.priorityGBox.Controls.Add(Me.uplinkCBox)
@@ -317,14 +317,14 @@ Partial Class ActivityProperties
         Me.priorityGBox.TabStop = False
         Me.priorityGBox.Text = "Priority"
         '
-        'ownlinkTBox
+        'downlinkTBox
         '
-        Me.ownlinkTBox.Location = New System.Drawing.Point(128, 70)
-        Me.ownlinkTBox.Multiline = True
-        Me.ownlinkTBox.Name = "ownlinkTBox"
-        Me.ownlinkTBox.Size = New System.Drawing.Size(144, 32)
-        Me.ownlinkTBox.TabIndex = 13
-        Me.ownlinkTBox.Text = ""
+        Me.downlinkTBox.Location = New System.Drawing.Point(128, 70)
+        Me.downlinkTBox.Multiline = True
+        Me.downlinkTBox.Name = "downlinkTBox"
+        Me.downlinkTBox.Size = New System.Drawing.Size(144, 32)
+        Me.downlinkTBox.TabIndex = 13
+        Me.downlinkTBox.Text = ""
         '
         'uplinkTBox
         '

@@ -32,11 +32,11 @@ Public Class Editor
 
         'Single Sol instance added for ease of tesing
         ReDim arraySol(0)
-        Dim everySol As EditorSol = New EditorSol("Sol 1", Me)
-        everySol.AddObservation("Mini-TES_Sky_Stare_Low_Angle_p10_AND_Ground", "Atmosphere")
-        everySol.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation +30 degrees", "Mini-TES", 0, "Sky", "Sky")
-        everySol.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation -20 degrees", "Mini-TES", 0, "Sky", "Sky")
-        arraySol(0) = everySol
+        Dim oneSol As EditorSol = New EditorSol("Sol 1", Me)
+        oneSol.AddObservation("Mini-TES_Sky_Stare_Low_Angle_p10_AND_Ground", "Atmosphere")
+        oneSol.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation +30 degrees", "Mini-TES", 0, "Sky", "Sky")
+        oneSol.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation -20 degrees", "Mini-TES", 0, "Sky", "Sky")
+        arraySol(0) = oneSol
 
         Me.redraw()
 
@@ -223,7 +223,7 @@ Public Class Editor
     Private Sub ToolBar3_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar3.ButtonClick
 
         ' Create the new Activity Properties window
-        Dim selObs As Object
+        Dim obsIndex As Object
         Dim newDetails As ActivityProperties
 
         ' Buttons are told apart by their ToolTipText, so these strings must match the designer's
@@ -251,19 +251,19 @@ Public Class Editor
                 ' Every selected observation gets its own new activity, and each gets its own
                 ' properties window.
                 If Not Me.arraySol(0).arrayObservation Is Nothing Then
-                    For selObs = 0 To UBound(Me.arraySol(0).arrayObservation, 1)
-                        If Me.arraySol(0).arrayObservation(selObs).isSelected Then
-                            Me.arraySol(0).arrayObservation(selObs).AddActivity(
+                    For obsIndex = 0 To UBound(Me.arraySol(0).arrayObservation, 1)
+                        If Me.arraySol(0).arrayObservation(obsIndex).isSelected Then
+                            Me.arraySol(0).arrayObservation(obsIndex).AddActivity(
                                     "New Activity", "", 0, "", "")
-                            Me.arraySol(0).arrayObservation(selObs).arrayActivity(UBound(Me.arraySol(0).arrayObservation(selObs).arrayActivity, 1)).setSelected()
+                            Me.arraySol(0).arrayObservation(obsIndex).arrayActivity(UBound(Me.arraySol(0).arrayObservation(obsIndex).arrayActivity, 1)).setSelected()
                             ' Expanding the observation makes the new activity visible on redraw.
-                            Me.arraySol(0).arrayObservation(selObs).isExpanded = True
+                            Me.arraySol(0).arrayObservation(obsIndex).isExpanded = True
                             Dim tempProperties As ActivityProperties = New ActivityProperties
                             tempProperties.MdiParent = Me.MdiParent
                             tempProperties.Show()
                             Me.redraw()
                         End If
-                    Next selObs
+                    Next obsIndex
                 End If
 
             Case "Check-In to Hopper"

@@ -33,41 +33,41 @@ Public Class Hopper
     Private Sub Hopper_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ReDim arraySol(2) 'dynamically resize the sol array to correct size
         'add sols manually here 
-        Dim p1 As New HopperSol("Sol 7 [Current Sol]", Me)
-        p1.AddObservation("Mini-TES_Mineralogy_Post_Backup Brushed", "Chemical")
-        p1.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation +30 degrees", "Mini-TES", 0, "Sky", "Sky")
-        p1.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation -20 degrees", "Mini-TES", 0, "Sky", "Sky")
-        p1.AddObservation("Pre_Brush_IDD_Spectroscopy_Humphrey", "Physics")
-        p1.arrayObservation(1).AddActivity("IDD_Unstow", "IDD", 0, "", "")
-        p1.arrayObservation(1).AddActivity("Open_APXS_doors", "APXS", 0, "", "")
-        p1.arrayObservation(1).AddActivity("Placement_APXS_Flats1", "APXS", 0, "", "")
-        p1.arrayObservation(1).AddActivity("Short_Flats1", "APXS", 0, "", "")
-        p1.arrayObservation(1).AddActivity("Hazcam_doc_of_APXS", "Hazcam", 0, "APXS", "")
-        p1.AddObservation("Post_Backup_Pancam_Brushed_Humphrey", "Chemcial")
-        p1.arrayObservation(2).AddActivity("4x1_Drive_Direction", "Pancam", 0, "", "")
-        p1.arrayObservation(2).AddActivity("CalTarget_L257_R1", "Pancam", 0, "L257", "R1")
-        Dim p2 As New HopperSol("Sol 8 [Current Sol+1]", Me)
-        p2.AddObservation("McKittrick Blue Stereo PC", "Chemical")
-        p2.arrayObservation(0).AddActivity("p2574", "Pancam", 0, "Lower_M271", "Rock")
-        p2.arrayObservation(0).AddActivity("p2803", "Pancam", 0, "L7R1", "Rock")
-        p2.AddObservation("Tau Anytime PC", "Atmosphere")
-        p2.arrayObservation(1).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
-        p2.AddObservation("Tau Anytime2 PC", "Atmosphere")
-        p2.arrayObservation(2).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
+        Dim sol7 As New HopperSol("Sol 7 [Current Sol]", Me)
+        sol7.AddObservation("Mini-TES_Mineralogy_Post_Backup Brushed", "Chemical")
+        sol7.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation +30 degrees", "Mini-TES", 0, "Sky", "Sky")
+        sol7.arrayObservation(0).AddActivity("MTES_20_MRAD_Elevation -20 degrees", "Mini-TES", 0, "Sky", "Sky")
+        sol7.AddObservation("Pre_Brush_IDD_Spectroscopy_Humphrey", "Physics")
+        sol7.arrayObservation(1).AddActivity("IDD_Unstow", "IDD", 0, "", "")
+        sol7.arrayObservation(1).AddActivity("Open_APXS_doors", "APXS", 0, "", "")
+        sol7.arrayObservation(1).AddActivity("Placement_APXS_Flats1", "APXS", 0, "", "")
+        sol7.arrayObservation(1).AddActivity("Short_Flats1", "APXS", 0, "", "")
+        sol7.arrayObservation(1).AddActivity("Hazcam_doc_of_APXS", "Hazcam", 0, "APXS", "")
+        sol7.AddObservation("Post_Backup_Pancam_Brushed_Humphrey", "Chemcial")
+        sol7.arrayObservation(2).AddActivity("4x1_Drive_Direction", "Pancam", 0, "", "")
+        sol7.arrayObservation(2).AddActivity("CalTarget_L257_R1", "Pancam", 0, "L257", "R1")
+        Dim sol8 As New HopperSol("Sol 8 [Current Sol+1]", Me)
+        sol8.AddObservation("McKittrick Blue Stereo PC", "Chemical")
+        sol8.arrayObservation(0).AddActivity("p2574", "Pancam", 0, "Lower_M271", "Rock")
+        sol8.arrayObservation(0).AddActivity("p2803", "Pancam", 0, "L7R1", "Rock")
+        sol8.AddObservation("Tau Anytime PC", "Atmosphere")
+        sol8.arrayObservation(1).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
+        sol8.AddObservation("Tau Anytime2 PC", "Atmosphere")
+        sol8.arrayObservation(2).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
 
-        Dim p3 As New HopperSol("Sol 9 [Current Sol+2]", Me)
-        p3.AddObservation("McKittrick Blue Stereo PC", "Chemical")
-        p3.arrayObservation(0).AddActivity("p2574", "Pancam", 0, "Lower_M271", "Rock")
-        p3.arrayObservation(0).AddActivity("p2803", "Pancam", 0, "L7R1", "Rock")
-        p3.AddObservation("Tau Anytime PC", "Atmosphere")
-        p3.arrayObservation(1).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
-        p3.AddObservation("Tau Anytime2 PC", "Atmosphere")
-        p3.arrayObservation(2).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
+        Dim sol9 As New HopperSol("Sol 9 [Current Sol+2]", Me)
+        sol9.AddObservation("McKittrick Blue Stereo PC", "Chemical")
+        sol9.arrayObservation(0).AddActivity("p2574", "Pancam", 0, "Lower_M271", "Rock")
+        sol9.arrayObservation(0).AddActivity("p2803", "Pancam", 0, "L7R1", "Rock")
+        sol9.AddObservation("Tau Anytime PC", "Atmosphere")
+        sol9.arrayObservation(1).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
+        sol9.AddObservation("Tau Anytime2 PC", "Atmosphere")
+        sol9.arrayObservation(2).AddActivity("p2600", "Pancam", 0, "Sun", "Sun")
 
 
-        arraySol(0) = p1
-        arraySol(1) = p2
-        arraySol(2) = p3
+        arraySol(0) = sol7
+        arraySol(1) = sol8
+        arraySol(2) = sol9
         redraw()
     End Sub
     ''' <summary>
@@ -137,13 +137,13 @@ Public Class Hopper
     ''' from. MdiParent must be a MainWin, or the CType throws.
     ''' </summary>
     Public Function checkOut(ByVal selObs As HopperObs)
-        Dim editCheck As Editor
-        editCheck = CType(MdiParent, MainWin).childEditor
+        Dim objEditor As Editor
+        objEditor = CType(MdiParent, MainWin).childEditor
 
-        editCheck.arraySol(0).AddObservation(selObs.NameLabel.Text, selObs.OwnerLabel.Text)
+        objEditor.arraySol(0).AddObservation(selObs.NameLabel.Text, selObs.OwnerLabel.Text)
         Dim tempObs As EditorObs
         ' The last element is taken as the new copy, so AddObservation must append.
-        tempObs = editCheck.arraySol(0).arrayObservation(UBound(editCheck.arraySol(0).arrayObservation))
+        tempObs = objEditor.arraySol(0).arrayObservation(UBound(objEditor.arraySol(0).arrayObservation))
         If Not selObs.arrayActivity Is Nothing Then
             Dim i As Object
             For i = 0 To UBound(selObs.arrayActivity)
@@ -197,26 +197,26 @@ Public Class Hopper
     End Sub
 
     Private Sub Destination_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panelmain.DragEnter
-        Dim obj As PictureBox
-        Dim parent As Observation
+        Dim dragPicture As PictureBox
+        Dim parentObs As Observation
         ' Default: no drag and drop.
-        obj = e.Data.GetData(GetType(PictureBox))
-        If obj Is Nothing Then Exit Sub
-        parent = obj.Parent
-        If parent.GetType().ToString() = "SAP_Prototype.EditorObs" Then
+        dragPicture = e.Data.GetData(GetType(PictureBox))
+        If dragPicture Is Nothing Then Exit Sub
+        parentObs = dragPicture.Parent
+        If parentObs.GetType().ToString() = "SAP_Prototype.EditorObs" Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
     Private Sub Destination_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panelmain.DragDrop
-        Dim obj As PictureBox
-        Dim parent As Observation
-        obj = e.Data.GetData(GetType(PictureBox))
-        parent = obj.Parent
-        If parent.GetType().ToString() = "SAP_Prototype.EditorObs" Then
+        Dim dragPicture As PictureBox
+        Dim parentObs As Observation
+        dragPicture = e.Data.GetData(GetType(PictureBox))
+        parentObs = dragPicture.Parent
+        If parentObs.GetType().ToString() = "SAP_Prototype.EditorObs" Then
             ' Dropping an editor observation hands it back to the editor's checkIn; the hopper
             ' list itself is not changed here.
-            TopWindow.childEditor.checkIn(parent)
+            TopWindow.childEditor.checkIn(parentObs)
         End If
     End Sub
 End Class

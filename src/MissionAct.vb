@@ -95,18 +95,18 @@ Public Class MissionAct
 
         ' Index of the new slot: 0 for the first product, otherwise one past the last. For
         ' example, UBound 2 gives 3.
-        Dim tmpMDat As Integer = 0
+        Dim myIndex As Integer = 0
 
         If Not arrayDataProduct Is Nothing Then
-            tmpMDat = UBound(arrayDataProduct) + 1
+            myIndex = UBound(arrayDataProduct) + 1
         End If
 
         ' ReDim Preserve grows the array by one and keeps existing entries. The new slot holds
         ' Nothing until it is assigned.
-        ReDim Preserve arrayDataProduct(tmpMDat)
+        ReDim Preserve arrayDataProduct(myIndex)
 
         ' The new MissionDat adds itself, hidden, to ParentForm.TreePanel in its constructor.
-        arrayDataProduct(tmpMDat) = New MissionDat(name, status, ParentForm)
+        arrayDataProduct(myIndex) = New MissionDat(name, status, ParentForm)
 
     End Sub
 

@@ -485,10 +485,10 @@ Public Class MissionLib
     ''' WindowsDefaultLocation lets Windows choose each window's position.
     ''' </summary>
     Public Sub openViewer(ByVal sender As System.Object, ByVal e As System.EventArgs) Implements Palette.openViewer
-        Dim Test As New Viewer
-        Test.StartPosition = FormStartPosition.WindowsDefaultLocation
-        Test.MdiParent = Me.MdiParent
-        Test.Show()
+        Dim newViewer As New Viewer
+        newViewer.StartPosition = FormStartPosition.WindowsDefaultLocation
+        newViewer.MdiParent = Me.MdiParent
+        newViewer.Show()
     End Sub
 
     ''' <summary>
@@ -533,7 +533,7 @@ Public Class MissionLib
     ''' the filter panel reverses both changes. The two branches must stay symmetric, or the height
     ''' drifts on every toggle.
     ''' </summary>
-    Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterArrow.Click
+    Private Sub FilterArrow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterArrow.Click
         Dim oldImage As Image = FilterArrow.Image
         If FilterPanel.Visible = True Then
             ' The relative path resolves against the current working directory. A missing file
