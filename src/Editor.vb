@@ -73,7 +73,7 @@ Public Class Editor
                 y = y + oneObservation.Height + 1
 
                 If oneObservation.isDetailed Then
-                    oneObservation.DetailPanel.Location() = New Point(x + 20, y - 1)
+                    oneObservation.DetailPanel.Location = New Point(x + 20, y - 1)
                     oneObservation.DetailPanel.Visible = True
                     y = y + oneObservation.DetailPanel.Height
                 Else
@@ -100,7 +100,7 @@ Public Class Editor
                             y = y + oneActivity.Height + 1
 
                             If oneActivity.isDetailed Then
-                                oneActivity.DetailPanel.Location() = New Point(x + 20, y - 1)
+                                oneActivity.DetailPanel.Location = New Point(x + 20, y - 1)
                                 oneActivity.DetailPanel.Visible = True
                                 y = y + oneActivity.DetailPanel.Height
                             Else

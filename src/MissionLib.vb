@@ -24,7 +24,7 @@ Public Class MissionLib
 
     Public ReadOnly Property TreePanel() As Panel Implements Palette.TreePanel
         Get
-            Return (Panelmain)
+            Return Panelmain
         End Get
     End Property
 
@@ -33,7 +33,7 @@ Public Class MissionLib
             ' MdiParent is typed Form, so this is an implicit narrowing to MainWin. It throws
             ' InvalidCastException when the parent is another form type, and it returns Nothing
             ' when the form has no MDI parent.
-            Return (MdiParent)
+            Return MdiParent
         End Get
     End Property
 
@@ -318,7 +318,7 @@ Public Class MissionLib
     ''' throws on Nothing.
     ''' </summary>
     Public Function redraw() Implements Palette.redraw
-        Dim i, j, k, l, m, n, p As Object
+        Dim i, j, k, l As Object
         Dim objSol As MissionSol
         Dim objObs As MissionObs
         Dim objAct As MissionAct
@@ -445,7 +445,6 @@ Public Class MissionLib
         Dim objObs As EditorObs
         Dim objAct As EditorAct
         Dim objDat As EditorDat
-        Dim j
         Dim k
         Dim selProduct As String
         Dim selInstrument As String
@@ -472,7 +471,7 @@ Public Class MissionLib
                 selPriority = selObs.arrayActivity(k).PriorityLabel.Text
                 selTarget = selObs.arrayActivity(k).TargetLabel.Text
                 selTargetType = selObs.arrayActivity(k).TargetTypeLabel.Text
-                objObs.AddActivity(selObs.arrayActivity(k).NameLabel.Text, selObs.arrayActivity(k).InstrumentLabel.Text, selObs.arrayActivity(k).PriorityLabel.Text, selObs.arrayActivity(k).TargetLabel.Text, selObs.arrayActivity(k).TargetTypeLabel.Text)
+                objObs.AddActivity(selProduct, selInstrument, selPriority, selTarget, selTargetType)
             Next k
         End If
         ' The new observation is selected, and the editor redraws so it shows up.
@@ -502,7 +501,7 @@ Public Class MissionLib
     End Sub
 
     Private Sub ToolBar3_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar3.ButtonClick
-        Dim i, j, k, l, m
+        Dim i, j
         ' Buttons are told apart by their tooltip text. Editing a ToolTipText in the designer
         ' silently disconnects that button from its case.
         Select Case e.Button.ToolTipText
