@@ -5,7 +5,7 @@
 Public Class Activity
     Inherits DataTreeNode
 
-    ' Label Cmponents added to the general DrawTreeNode
+    ' Label Components added to the general DataTreeNode
     Friend InstrumentLabel As New Label
     Friend PriorityLabel As New Label
     Friend TargetLabel As New Label

@@ -12,7 +12,7 @@ Public Class EditorAct
             myTarget, myTargetType, myParent)
 
 
-        '   DrawTreeNode Definitions
+        '   DataTreeNode Definitions
         Me.Size = New Size(300, 20)
         Me.BorderStyle = BorderStyle.None
         Me.BackColor = Color.WhiteSmoke
@@ -71,7 +71,7 @@ Public Class EditorAct
         '   INITIAL VISUAL NODE STATUS
         Me.Visible = False
 
-        '   ADD DrawTreeNode TO TopPanel
+        '   ADD DataTreeNode TO TreePanel
         ParentForm.TreePanel.Controls.Add(Me)
         ParentForm.TreePanel.Controls.Add(DetailPanel)
 

@@ -15,7 +15,7 @@ Public Class HopperAct
             myTarget, myTargetType, myParent)
 
 
-        '   DrawTreeNode Definitions
+        '   DataTreeNode Definitions
         Me.Size = New Size(300, 20)
         Me.BorderStyle = BorderStyle.None
         Me.BackColor = Color.WhiteSmoke
@@ -74,7 +74,7 @@ Public Class HopperAct
         '   INITIAL VISUAL NODE STATUS
         Me.Visible = False
 
-        '   ADD DrawTreeNode TO TopPanel
+        '   ADD DataTreeNode TO TreePanel
         ParentForm.TreePanel.Controls.Add(Me)
         ParentForm.TreePanel.Controls.Add(DetailPanel)
 

@@ -18,7 +18,7 @@ Public Class MissionAct
             myTarget, myTargetType, myParent)
 
 
-        '   DrawTreeNode Definitions
+        '   DataTreeNode Definitions
         Me.Size = New Size(300, 20)
         Me.BorderStyle = BorderStyle.None
         Me.BackColor = Color.WhiteSmoke
@@ -83,7 +83,7 @@ Public Class MissionAct
         '   INITIAL VISUAL NODE STATUS
         Me.Visible = False
 
-        '   ADD DrawTreeNode TO TopPanel
+        '   ADD DataTreeNode TO TreePanel
         ParentForm.TreePanel.Controls.Add(Me)
         ParentForm.TreePanel.Controls.Add(DetailPanel)
 

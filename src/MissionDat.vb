@@ -11,7 +11,7 @@ Public Class MissionDat
 
         MyBase.New(myName, myStatus, myParent)
 
-        '   DrawTreeNode Definitions
+        '   DataTreeNode Definitions
         Me.Size = New Size(300, 40)
         Me.BorderStyle = BorderStyle.None
         Me.BackColor = Color.White
@@ -62,7 +62,7 @@ Public Class MissionDat
         '   INITIAL VISUAL NODE STATUS
         Me.Visible = False
 
-        '   ADD DrawTreeNode TO TopPanel
+        '   ADD DataTreeNode TO TreePanel
         ParentForm.TreePanel.Controls.Add(Me)
         ' The row and its detail panel are both added to TreePanel as siblings.
         ParentForm.TreePanel.Controls.Add(DetailPanel)
